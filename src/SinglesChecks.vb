@@ -50,6 +50,7 @@ Public Class SinglesChecks
 
     Private Sub SinglesChecks_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Closed
         My.Settings.UserSettingsMusicFolder = LabelInvoerFolder.Text
+        My.Settings.UserSettingsIncludeSubDir = CheckBoxInclSubDir.Checked
         My.Settings.UserSettingsSurpressIgnoreCheck1 = CheckBoxCheck1SurpressIgnore.Checked
         My.Settings.UserSettingsAdditionalFramesToKeep = TextBoxAdditionalFramesToKeep.Text
         My.Settings.UserSettingsDeleteFrameCheckBoxTitle = CheckBoxDeleteFrameTitle.Checked
