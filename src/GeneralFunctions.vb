@@ -10,7 +10,7 @@ Public Class GeneralFunctions
     'directory string.
     Public Shared Function RelPathRef(ByVal SourcePath As String, ByVal TargetPath As String) As String
         Dim Separator As Char
-        Separator = "\"c
+        Separator = System.IO.Path.DirectorySeparatorChar
         Dim Source() As String = SourcePath.Split(Separator)
         Dim Target() As String = TargetPath.Split(Separator)
 

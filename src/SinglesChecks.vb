@@ -1201,7 +1201,7 @@ Public Class SinglesChecks
                 If TestInteger >= 0 Then
                     For j As Integer = 1 To CInt(Int(PlaylistEntry.Substring(TestInteger - 1, 1)))
                         If ArrayOfRatings(j) Then
-                            PlaylistEntry = TextBoxPlaylistPrefix.Text + "Rating" + Str(j) + "-5star" + PlaylistExt
+                            PlaylistEntry = TextBoxPlaylistPrefix.Text + "Rating" + CStr(j) + "-5star" + PlaylistExt
                             System.IO.File.AppendAllText( _
                                 PlayListFolderStr + "\" + PlaylistEntry, _
                                 RelPathName + FileName + Environment.NewLine, _
