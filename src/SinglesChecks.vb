@@ -501,7 +501,7 @@ Public Class SinglesChecks
                             ListOutput = ListOutput + ", Error: TagLen <= End of last frame!"
                         End If
                         If Testbyte = &H0 Then
-                            ListOutput = ListOutput + ", Info: Padding bytes=" + Convert.ToString(TagLength + 10 - StartPosFrameSize)
+                            ListOutput = ListOutput + ", Info: Padding bytes=" + Convert.ToString(TagLength + 10 - StartPosFrameSize + 1)
                             ReadFileStream.Position = TagLength + 10
                             Testbyte = CByte(ReadFileStream.ReadByte)
                             If Testbyte <> &HFFS Then

@@ -40,6 +40,10 @@ Public MustInherit Class SinglesChecksFixture
 
     'An mp3 file: an ID3v2.3 tag of the frames and the padding, then the start of an audio frame.
     Protected Function Mp3(ByVal name As String, ByVal padding As Integer, ByVal ParamArray frames As Byte()()) As String
+        Return Save(name, Tagged(padding, frames))
+    End Function
+
+    Protected Shared Function Tagged(ByVal padding As Integer, ByVal ParamArray frames As Byte()()) As Byte()
         Dim tag As New List(Of Byte)
         For Each framed In frames
             tag.AddRange(framed)
@@ -49,9 +53,12 @@ Public MustInherit Class SinglesChecksFixture
         Dim bytes As New List(Of Byte) From {&H49, &H44, &H33, 3, 0, 0, _
             CByte(size >> 21 And &H7F), CByte(size >> 14 And &H7F), CByte(size >> 7 And &H7F), CByte(size And &H7F)}
         bytes.AddRange(tag)
-        bytes.AddRange({&HFF, &HFB, &H90, &H0})
-        Return Save(name, bytes.ToArray())
+        bytes.AddRange(Audio)
+        Return bytes.ToArray()
     End Function
+
+    'The start of an audio frame, and all of a file without a tag.
+    Protected Shared ReadOnly Audio As Byte() = {&HFF, &HFB, &H90, &H0, 0, 0, 0, 0, 0, 0, 0, 0}
 
     Protected Function Save(ByVal name As String, ByVal bytes As Byte()) As String
         Dim file As String = Path.Combine(Music, name)
