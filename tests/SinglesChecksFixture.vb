@@ -22,11 +22,10 @@ Public MustInherit Class SinglesChecksFixture
         Global.SinglesUtil.My.Settings.UserSettingsPlayListFolder = PlayLists
     End Sub
 
-    Protected Function OpenForm() As SinglesChecks
+    Protected Sub OpenForm()
         Checks = New SinglesChecks()
         Checks.Show()
-        Return Checks
-    End Function
+    End Sub
 
     'A button does nothing while its tab page is not the selected one.
     Protected Sub Click(ByVal tab As TabPage, ByVal button As Button)
