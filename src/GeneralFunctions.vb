@@ -34,10 +34,10 @@ Public Class GeneralFunctions
             RelPathRef = SourcePath
         Else
             Dim ParentDirs As String
-            ParentDirs = ".." & Separator & ".." & Separator & ".." & Separator & ".." & Separator & ".." & Separator & ".." & Separator & ".." & Separator & ".." & Separator
+            ParentDirs = String.Concat(Enumerable.Repeat(".." & Separator, TargetUBnd - CommonSegsNum))
             Dim NumParentDirs As Integer
             ' Each "..\" is three characters. For source C:\a\b\x and target C:\a\c\d, two
-            ' segments match and 3*(3-1) gives six, so "..\..\". Left caps this at eight levels.
+            ' segments match and 3*(3-1) gives six, so "..\..\": one for each level of the target.
             NumParentDirs = 3 * (TargetUBnd - CommonSegsNum)
 
             RelPathRef = Microsoft.VisualBasic.Strings.Left(ParentDirs, NumParentDirs)

@@ -136,6 +136,9 @@ Public Class SinglesChecks
 
         SinglesCheck1ListBox.Items.Clear()
         SinglesCheck1ListBox.Refresh()
+        If Totalmp3Files = 0 Then
+            Exit Sub
+        End If
         Check1ProgressBar.Maximum = Totalmp3Files - 1
 
         For RowCounter = 0 To Totalmp3Files - 1
@@ -170,7 +173,7 @@ Public Class SinglesChecks
                         BreakFromFor1 = True
                     End If
 
-                    If Not BreakFromFor1 Then
+                    If Not BreakFromFor1 And TestElementName <> "" Then
                         TempChar = TestElementName(0)
                         If Char.IsLetter(TempChar) And Char.IsLower(TempChar) Then
                             SinglesCheck1ListBox.Items.Add("Found : " + "'" + TestElementName + "' in : " + TestTrackName + " folder : " + TestDirectoryName)
@@ -204,6 +207,9 @@ Public Class SinglesChecks
 
         SinglesCheck2ListBox.Items.Clear()
         SinglesCheck2ListBox.Refresh()
+        If Totalmp3Files = 0 Then
+            Exit Sub
+        End If
         Check2ProgressBar.Maximum = Totalmp3Files - 1
 
         Counter_i = 0
@@ -211,7 +217,7 @@ Public Class SinglesChecks
         Do
             CompareTrackName = SinglesDirGrid.Rows(Counter_j).Cells(0).Value
             j_End_Of_List = CompareTrackName.IndexOf(TestSplit)
-            CompareTrackNameShort = CompareTrackName.Substring(0, j_End_Of_List)
+            CompareTrackNameShort = CompareTrackName.Substring(0, Math.Max(0, j_End_Of_List))
             StartsWithTe = CompareTrackNameShort.StartsWith("The ")
 
             Check2ProgressBar.Value = Counter_j
@@ -234,7 +240,7 @@ Public Class SinglesChecks
                         Case Is > CompareTrackNameShort
                             Break2 = True
                     End Select
-                    If Counter_i >= Totalmp3Files - 1 Then
+                    If Counter_i > Totalmp3Files - 1 Then
                         Break2 = True
                     End If
                 Loop Until Break2
@@ -268,6 +274,9 @@ Public Class SinglesChecks
 
         SinglesCheck3ListBox.Items.Clear()
         SinglesCheck3ListBox.Refresh()
+        If Totalmp3Files < 2 Then
+            Exit Sub
+        End If
         Check3ProgressBar.Maximum = Totalmp3Files - 2
 
         Counter_j = 0
@@ -275,7 +284,7 @@ Public Class SinglesChecks
         Do
             TestTrackName = SinglesDirGrid.Rows(Counter_j).Cells(0).Value
             Counter_k = TestTrackName.IndexOf(TestSplit)
-            TestArtistName = TestTrackName.Substring(0, Counter_k)
+            TestArtistName = TestTrackName.Substring(0, Math.Max(0, Counter_k))
 
             If TestArtistName.StartsWith("The ") Then
                 TestArtistName = TestArtistName.Remove(0, 4)
@@ -289,7 +298,7 @@ Public Class SinglesChecks
                     BreakFromFor3 = False
                     CompareTrackName = SinglesDirGrid.Rows(Counter_i).Cells(0).Value
                     Counter_k = CompareTrackName.IndexOf(TestSplit)
-                    CompareArtistName = CompareTrackName.Substring(0, Counter_k)
+                    CompareArtistName = CompareTrackName.Substring(0, Math.Max(0, Counter_k))
                     If CompareArtistName.StartsWith("The ") Then
                         CompareArtistName = CompareArtistName.Remove(0, 4)
                     End If
@@ -384,6 +393,9 @@ Public Class SinglesChecks
 
         SinglesCheck4ListBox.Items.Clear()
         SinglesCheck4ListBox.Refresh()
+        If Totalmp3Files = 0 Then
+            Exit Sub
+        End If
         Check4ProgressBar.Maximum = Totalmp3Files - 1
 
         OutputFileName = PlayListFolderStr + "\" + OutputFileName
@@ -556,6 +568,9 @@ Public Class SinglesChecks
 
         SinglesCheckLyricsLanListBox.Items.Clear()
         SinglesCheckLyricsLanListBox.Refresh()
+        If Totalmp3Files = 0 Then
+            Exit Sub
+        End If
         CheckLyricsLanProgressBar.Maximum = Totalmp3Files - 1
 
         Counter_i = 0
@@ -728,6 +743,9 @@ Public Class SinglesChecks
 
         SinglesCheckRemoveTagsListBox.Items.Clear()
         SinglesCheckRemoveTagsListBox.Refresh()
+        If Totalmp3Files = 0 Then
+            Exit Sub
+        End If
         RemoveTagsProgressBar.Maximum = Totalmp3Files - 1
 
         Counter_i = 0
@@ -859,6 +877,8 @@ Public Class SinglesChecks
                         ReadFileStream.Read(RemainingBytes, 0, RemainingLen)
                         ReadFileStream.Position = StartPosFrame
                         ReadFileStream.Write(RemainingBytes, 0, RemainingLen)
+                        'The bytes freed at the end of the tag become padding.
+                        ReadFileStream.Write(New Byte(EndPosFrame - StartPosFrame - 1) {}, 0, EndPosFrame - StartPosFrame)
                         ReadFileStream.Position = StartPosFrame
 
                         Testbyte = CByte(ReadFileStream.ReadByte)
@@ -925,6 +945,9 @@ Public Class SinglesChecks
         Dim ArrayOfRatings(NbrOfHighestRating) As Boolean
 
         ListBoxPlaylist.Items.Clear()
+        If Totalmp3Files = 0 Then
+            Exit Sub
+        End If
         ListBoxPlaylist.Items.Add("STEP 1/3: Reading ID2v3 tags from mp3 files ...")
         ListBoxPlaylist.Refresh()
         TextBoxAction.Text = "Reading tags ..."
@@ -1023,9 +1046,12 @@ Public Class SinglesChecks
                                 Testbyte = CByte(ReadFileStream.ReadByte)
                                 Testbyte = CByte(ReadFileStream.ReadByte)
                                 For TestInteger = 1 To CInt(SizeOfFrame - 3) Step 2
-                                    Testbyte = CByte(ReadFileStream.ReadByte + ReadFileStream.ReadByte)
-                                    If Testbyte > 0 Then
-                                        TagValue = CStr(TagValue + Chr(Testbyte))
+                                    Dim CharCode As Integer = ReadFileStream.ReadByte + ReadFileStream.ReadByte * &H100
+                                    If Testbyte = &HFFS Then 'byte order mark FE FF: big-endian
+                                        CharCode = (CharCode And &HFF) * &H100 + (CharCode >> 8)
+                                    End If
+                                    If CharCode > 0 Then
+                                        TagValue = CStr(TagValue + ChrW(CharCode))
                                     End If
                                 Next
 
@@ -1064,7 +1090,7 @@ Public Class SinglesChecks
                         Case "TYER"
                             If CheckBoxPlaylistYear.CheckState <> CheckState.Unchecked _
                                 Or CheckBoxPlaylistDecade.CheckState <> CheckState.Unchecked Then
-                                If Val(TagValue) > 1900 And Val(TagValue) < 3000 And TagValue <> "" Then
+                                If Val(TagValue) > 1900 And Val(TagValue) < 3000 And TagValue <> "" And Path.GetFileName(TagValue) = TagValue Then
                                     If CheckBoxPlaylistYear.CheckState Then
                                         PlaylistEntry = TextBoxPlaylistPrefix.Text + "Year" + TagValue + PlaylistExt
                                         FileNameOutput(0, NbrOfEntries) = PlaylistEntry
@@ -1087,7 +1113,7 @@ Public Class SinglesChecks
                             End If
                         Case "TCON"
                             If CheckBoxPlaylistGenre.CheckState <> CheckState.Unchecked Then
-                                If TagValue <> "" Then
+                                If TagValue <> "" And Path.GetFileName(TagValue) = TagValue Then
                                     PlaylistEntry = TextBoxPlaylistPrefix.Text + "Genre" + TagValue + PlaylistExt
                                     FileNameOutput(0, NbrOfEntries) = PlaylistEntry
                                     FileNameOutput(1, NbrOfEntries) = FileName
@@ -1100,7 +1126,7 @@ Public Class SinglesChecks
                             End If
                         Case "TLAN"
                             If CheckBoxPlaylistLanguage.CheckState <> CheckState.Unchecked Then
-                                If TagValue <> "" Then
+                                If TagValue <> "" And Path.GetFileName(TagValue) = TagValue Then
                                     PlaylistEntry = TextBoxPlaylistPrefix.Text + "Language" + TagValue + PlaylistExt
                                     FileNameOutput(0, NbrOfEntries) = PlaylistEntry
                                     FileNameOutput(1, NbrOfEntries) = FileName
@@ -1143,7 +1169,7 @@ Public Class SinglesChecks
         ReDim Preserve DirNameOutput(NbrOfEntries - 1)
 
         TestInteger = UBound(FileNameOutput, 2)
-        ProgressBarPlaylists.Maximum = TestInteger
+        ProgressBarPlaylists.Maximum = Math.Max(0, TestInteger)
 
         Randomize()
         If CheckBoxPlaylistRandomize.CheckState <> CheckState.Unchecked Then
@@ -1168,7 +1194,7 @@ Public Class SinglesChecks
 
         ProgressBarPlaylists.Value = 0
         TestInteger = UBound(FileNameOutput, 2)
-        ProgressBarPlaylists.Maximum = TestInteger
+        ProgressBarPlaylists.Maximum = Math.Max(0, TestInteger)
         ListBoxPlaylist.Items.Add("STEP 3/3: Creating playlist files ...")
         TextBoxAction.Text = "Writing playlists ..."
         TextBoxAction.Refresh()

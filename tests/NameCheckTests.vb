@@ -25,14 +25,14 @@ Public Class NameCheckTests
 
     <Fact>
     Public Sub Check2PairsArtistWithTheArtist()
-        Mp3Files("Abba - z.mp3", "Beatles - x.mp3", "The Beatles - y.mp3")
+        Mp3Files("Abba - z.mp3", "Beatles - x.mp3", "Intro.mp3", "The Beatles - y.mp3")
         Click(Checks.TabCheck2, Checks.Check2Button)
         Assert.Equal({"Beatles - x.mp3 <-> The Beatles - y.mp3"}, Lines(Checks.SinglesCheck2ListBox))
     End Sub
 
     <Fact>
     Public Sub Check3ListsLikelyMisspelledArtists()
-        Mp3Files("Madonna - a.mp3", "Madona - b.mp3", "Metallica - c.mp3")
+        Mp3Files("Madonna - a.mp3", "Madona - b.mp3", "Intro.mp3", "Metallica - c.mp3")
         Click(Checks.TabCheck3, Checks.Check3Button)
         Assert.Equal({"Madona ? Madonna (Madona - b.mp3 ; Madonna - a.mp3"}, Lines(Checks.SinglesCheck3ListBox))
     End Sub

@@ -16,7 +16,7 @@ Public Class PlayListTests
         Mp3("Beatles - Help.mp3", 20, Text("TYER", "1965"), Text("TCON", "Pop"), Text("TLAN", "eng"), Popm(196))
         Mp3(Path.Combine("sub", "Kinks - Lola.mp3"), 20, Text("TYER", "1970"), _
             Frame("TCON", 1, &HFF, &HFE, AscW("R"c), 0, AscW("o"c), 0, AscW("c"c), 0, AscW("k"c), 0), Popm(128))
-        Mp3("Unknown - Year.mp3", 20, Text("TYER", "abcd"))
+        Mp3("Unknown - Year.mp3", 20, Text("TYER", "abcd"), Text("TCON", "Rock/Pop"))
         Global.SinglesUtil.My.Settings.UserSettingsPlayListCheckBoxHigherRating = True
         OpenForm()
         Click(Checks.TabPlayLists, Checks.ButtonGeneratePlaylists)
@@ -35,6 +35,14 @@ Public Class PlayListTests
         Next
         Assert.Equal({help, lola}, PlayList("PlaylistRating3-5star.m3u"))
         Assert.Contains("Unknown - Year.mp3 : Skipped invalid Year data (TYER): abcd", Lines(Checks.ListBoxPlaylist))
+        Assert.Contains("Unknown - Year.mp3 : Skipped invalid genre data (TCON): Rock/Pop", Lines(Checks.ListBoxPlaylist))
+
+        'With no playlist ticked there is no entry, and the run still ends.
+        For Each box In {Checks.CheckBoxPlaylistYear, Checks.CheckBoxPlaylistDecade, Checks.CheckBoxPlaylistRating, Checks.CheckBoxPlaylistGenre, Checks.CheckBoxPlaylistLanguage}
+            box.Checked = False
+        Next
+        Checks.ButtonGeneratePlaylists.PerformClick()
+        Assert.Equal("Done!", Checks.TextBoxAction.Text)
     End Sub
 
     Private Shared Function Folder(ByVal ParamArray segments As String()) As String

@@ -51,12 +51,14 @@ Public Class TagTests
         Dim sylt As Byte() = Lyrics("SYLT", 0, "eng")
         Dim priv As Byte() = Frame("PRIV", 1, 2, 3)
         Dim file As String = Mp3("a.mp3", 10, Text("TIT2", "Help"), txxx, priv, sylt, Text("TALB", "Help!"))
+        Dim unpadded As String = Mp3("c.mp3", 0, Text("TIT2", "Help"), txxx)
         OpenForm()
         Checks.TextBoxAdditionalFramesToKeep.Text = "priv"
         Click(Checks.TabDeleteFrame, Checks.RemoveTagsExecuteButton)
 
         Assert.Equal(Tagged(10 + txxx.Length + sylt.Length, Text("TIT2", "Help"), priv, Text("TALB", "Help!")), IO.File.ReadAllBytes(file))
         Assert.Equal("a.mp3; Removed:TXXX; Removed:SYLT", Lines(Checks.SinglesCheckRemoveTagsListBox)(0))
+        Assert.Equal(Tagged(txxx.Length, Text("TIT2", "Help")), IO.File.ReadAllBytes(unpadded))
         Assert.Equal(Audio, IO.File.ReadAllBytes(Untagged))
     End Sub
 End Class
