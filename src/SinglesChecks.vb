@@ -375,11 +375,11 @@ Public Class SinglesChecks
         Dim ReadFileStream As FileStream
         Dim ListSeperator As Char = ";"
         Dim Testbyte As Byte
-        Dim Tag3Found As String
-        Dim TagFound3Value As String
+        Dim FrameId As String
+        Dim FrameList As String
         Dim TagLength As Integer
-        Dim TagSize24bit As Integer
-        Dim TagSize16bit As Integer
+        Dim SizeOfFrame As Integer
+        Dim FrameFlags As Integer
 
         Dim StartPosFrameSize As Integer
 
@@ -409,7 +409,7 @@ Public Class SinglesChecks
             Check4ProgressBar.Value = Counter_i
             TestFileName = SinglesDirGrid.Rows(Counter_i).Cells(0).Value
 
-            TagFound3Value = ""
+            FrameList = ""
             ListOutput = ""
 
             ReadFileStream = File.Open(CStr(SinglesDirGrid.Rows(Counter_i).Cells(1).Value) + "\" + TestFileName, FileMode.Open, FileAccess.Read)
@@ -465,34 +465,34 @@ Public Class SinglesChecks
 
                 BreakFromFor4 = False
                 Do
-                    Tag3Found = Chr(ReadFileStream.ReadByte) + Chr(ReadFileStream.ReadByte) + Chr(ReadFileStream.ReadByte) + _
+                    FrameId = Chr(ReadFileStream.ReadByte) + Chr(ReadFileStream.ReadByte) + Chr(ReadFileStream.ReadByte) + _
                     Chr(ReadFileStream.ReadByte)
 
                     Testbyte = CByte(ReadFileStream.ReadByte)
-                    TagSize24bit = Testbyte * 256 * 256 * 256
+                    SizeOfFrame = Testbyte * 256 * 256 * 256
                     Testbyte = CByte(ReadFileStream.ReadByte)
-                    TagSize24bit = TagSize24bit + (Testbyte * 256 * 256)
+                    SizeOfFrame = SizeOfFrame + (Testbyte * 256 * 256)
                     Testbyte = CByte(ReadFileStream.ReadByte)
-                    TagSize24bit = TagSize24bit + (Testbyte * 256)
+                    SizeOfFrame = SizeOfFrame + (Testbyte * 256)
                     Testbyte = CByte(ReadFileStream.ReadByte)
-                    TagSize24bit = TagSize24bit + Testbyte
+                    SizeOfFrame = SizeOfFrame + Testbyte
                     Testbyte = CByte(ReadFileStream.ReadByte)
-                    TagSize16bit = Testbyte * 256
+                    FrameFlags = Testbyte * 256
                     Testbyte = CByte(ReadFileStream.ReadByte)
-                    TagSize16bit = TagSize16bit + Testbyte
+                    FrameFlags = FrameFlags + Testbyte
 
-                    TagFound3Value = TagFound3Value + ListSeperator + Tag3Found + ListSeperator + Convert.ToString(TagSize24bit) + ListSeperator + Convert.ToString(TagSize16bit)
+                    FrameList = FrameList + ListSeperator + FrameId + ListSeperator + Convert.ToString(SizeOfFrame) + ListSeperator + Convert.ToString(FrameFlags)
 
                     Testbyte = CByte(ReadFileStream.ReadByte)
                     Select Case Testbyte
                         Case &H0
-                            ReadFileStream.Position += TagSize24bit - 2
+                            ReadFileStream.Position += SizeOfFrame - 2
                             Testbyte = CByte(ReadFileStream.ReadByte)
                             If Testbyte = 0 Then
                                 NbrOfNulTerminatedStr += 1
                             End If
                         Case &H1
-                            ReadFileStream.Position += TagSize24bit - 3
+                            ReadFileStream.Position += SizeOfFrame - 3
                             Testbyte = CByte(ReadFileStream.ReadByte)
                             If Testbyte = &H0 Then
                                 Testbyte = CByte(ReadFileStream.ReadByte)
@@ -503,7 +503,7 @@ Public Class SinglesChecks
                                 NbrOfNulTerminatedStr += 1
                             End If
                         Case Else
-                            ReadFileStream.Position += TagSize24bit - 1
+                            ReadFileStream.Position += SizeOfFrame - 1
                     End Select
 
                     Testbyte = CByte(ReadFileStream.ReadByte)
@@ -529,7 +529,7 @@ Public Class SinglesChecks
                 ListOutput = ListOutput + ", Info: file has no IDV2.3 header"
             End If
 
-            TestFileName = TestFileName + ListSeperator + ListOutput + ListSeperator + TagFound3Value
+            TestFileName = TestFileName + ListSeperator + ListOutput + ListSeperator + FrameList
 
             SinglesCheck4ListBox.Items.Add(TestFileName)
             SinglesCheck4ListBox.SelectedIndex = Counter_i
@@ -553,10 +553,10 @@ Public Class SinglesChecks
         Dim ReadFileStream As FileStream
         Dim ListSeperator As String = "; "
         Dim Testbyte As Byte
-        Dim Tag3Found As String
-        Dim TagSize29bit As Integer
-        Dim TagSize24bit As Integer
-        Dim TagSize16bit As Integer
+        Dim FrameId As String
+        Dim TagLength As Integer
+        Dim SizeOfFrame As Integer
+        Dim FrameFlags As Integer
 
         Dim StartPosFrameSize As Integer
         Dim StartPosFrameData As Integer
@@ -611,50 +611,50 @@ Public Class SinglesChecks
             If Testbyte > &H7FS Then
                 HasID3v2 = False
             End If
-            TagSize29bit = Testbyte * 128 * 128 * 128
+            TagLength = Testbyte * 128 * 128 * 128
             Testbyte = CByte(ReadFileStream.ReadByte)
             If Testbyte > &H7FS Then
                 HasID3v2 = False
             End If
-            TagSize24bit = TagSize29bit + (Testbyte * 128 * 128)
+            TagLength = TagLength + (Testbyte * 128 * 128)
             Testbyte = CByte(ReadFileStream.ReadByte)
             If Testbyte > &H7FS Then
                 HasID3v2 = False
             End If
-            TagSize16bit = TagSize24bit + (Testbyte * 128)
+            TagLength = TagLength + (Testbyte * 128)
             Testbyte = CByte(ReadFileStream.ReadByte)
             If Testbyte > &H7FS Then
                 HasID3v2 = False
             End If
-            TagSize16bit = TagSize16bit + Testbyte
+            TagLength = TagLength + Testbyte
 
             If HasID3v2 Then
                 BreakFromFor4 = False
                 Do
-                    Tag3Found = Chr(ReadFileStream.ReadByte) + Chr(ReadFileStream.ReadByte) + Chr(ReadFileStream.ReadByte) + _
+                    FrameId = Chr(ReadFileStream.ReadByte) + Chr(ReadFileStream.ReadByte) + Chr(ReadFileStream.ReadByte) + _
                     Chr(ReadFileStream.ReadByte)
 
                     Testbyte = CByte(ReadFileStream.ReadByte)
-                    TagSize24bit = CInt(Testbyte) * &H100 * &H100 * &H100
+                    SizeOfFrame = Testbyte * &H100 * &H100 * &H100
                     Testbyte = CByte(ReadFileStream.ReadByte)
-                    TagSize24bit = TagSize24bit + CInt(Testbyte) * &H100 * &H100
+                    SizeOfFrame = SizeOfFrame + Testbyte * &H100 * &H100
                     Testbyte = CByte(ReadFileStream.ReadByte)
-                    TagSize24bit = TagSize24bit + CInt(Testbyte) * &H100
+                    SizeOfFrame = SizeOfFrame + Testbyte * &H100
                     Testbyte = CByte(ReadFileStream.ReadByte)
-                    TagSize24bit = TagSize24bit + CInt(Testbyte)
+                    SizeOfFrame = SizeOfFrame + Testbyte
 
                     Testbyte = CByte(ReadFileStream.ReadByte)
-                    TagSize16bit = CInt(Testbyte) * &H100
+                    FrameFlags = Testbyte * &H100
                     Testbyte = CByte(ReadFileStream.ReadByte)
-                    TagSize16bit = TagSize16bit + CInt(Testbyte)
+                    FrameFlags = FrameFlags + Testbyte
 
                     StartPosFrameData = CInt(ReadFileStream.Position)
 
-                    If Tag3Found = "USLT" Or Tag3Found = "SYLT" Then
-                        If Tag3Found = "USLT" Then
+                    If FrameId = "USLT" Or FrameId = "SYLT" Then
+                        If FrameId = "USLT" Then
                             LastFileName = LastFileName + ListSeperator + "USLT frame found at position " + _
                                 Convert.ToString(ReadFileStream.Position)
-                        ElseIf Tag3Found = "SYLT" Then
+                        ElseIf FrameId = "SYLT" Then
                             LastFileName = LastFileName + ListSeperator + "SYLT frame found at position " + _
                                 Convert.ToString(ReadFileStream.Position)
                         End If
@@ -674,7 +674,7 @@ Public Class SinglesChecks
                                     Convert.ToString(Testbyte)
                         End Select
                     End If
-                    ReadFileStream.Position = StartPosFrameData + TagSize24bit
+                    ReadFileStream.Position = StartPosFrameData + SizeOfFrame
                     Testbyte = CByte(ReadFileStream.ReadByte)
                     If Testbyte = &H0 Or Testbyte = &HFFS Then
                         StartPosFrameSize = CInt(ReadFileStream.Position)
@@ -732,8 +732,8 @@ Public Class SinglesChecks
         Dim ReadFileStream As FileStream
         Dim ListSeperator As String = ";"
         Dim Testbyte As Byte
-        Dim Tag3Found As String
-        Dim TagSize24bit As Integer
+        Dim FrameId As String
+        Dim TagLength As Integer
         Dim StartPosFrame As Integer
         Dim EndPosFrame As Integer
         Dim BreakFromFor4 As Boolean
@@ -829,49 +829,49 @@ Public Class SinglesChecks
             If Testbyte > &H7FS Then
                 HasID3v2 = False
             End If
-            TagSize24bit = Testbyte * 128 * 128 * 128
+            TagLength = Testbyte * 128 * 128 * 128
             Testbyte = CByte(ReadFileStream.ReadByte)
             If Testbyte > &H7FS Then
                 HasID3v2 = False
             End If
-            TagSize24bit = TagSize24bit + (Testbyte * 128 * 128)
+            TagLength = TagLength + (Testbyte * 128 * 128)
             Testbyte = CByte(ReadFileStream.ReadByte)
             If Testbyte > &H7FS Then
                 HasID3v2 = False
             End If
-            TagSize24bit = TagSize24bit + (Testbyte * 128)
+            TagLength = TagLength + (Testbyte * 128)
             Testbyte = CByte(ReadFileStream.ReadByte)
             If Testbyte > &H7FS Then
                 HasID3v2 = False
             End If
-            TagSize24bit = TagSize24bit + Testbyte
+            TagLength = TagLength + Testbyte
 
             If HasID3v2 Then
                 BreakFromFor4 = False
                 Do
                     StartPosFrame = CInt(ReadFileStream.Position)
 
-                    Tag3Found = CStr(Chr(ReadFileStream.ReadByte) + Chr(ReadFileStream.ReadByte) + Chr(ReadFileStream.ReadByte) + _
-                    Chr(ReadFileStream.ReadByte))
+                    FrameId = Chr(ReadFileStream.ReadByte) + Chr(ReadFileStream.ReadByte) + Chr(ReadFileStream.ReadByte) + _
+                    Chr(ReadFileStream.ReadByte)
 
                     Testbyte = CByte(ReadFileStream.ReadByte)
-                    Dim TagFrameSize24bit As Integer = CInt(Testbyte) * &H100 * &H100 * &H100
+                    Dim SizeOfFrame As Integer = Testbyte * &H100 * &H100 * &H100
                     Testbyte = CByte(ReadFileStream.ReadByte)
-                    TagFrameSize24bit = TagFrameSize24bit + CInt(Testbyte) * &H100 * &H100
+                    SizeOfFrame = SizeOfFrame + Testbyte * &H100 * &H100
                     Testbyte = CByte(ReadFileStream.ReadByte)
-                    TagFrameSize24bit = TagFrameSize24bit + CInt(Testbyte) * &H100
+                    SizeOfFrame = SizeOfFrame + Testbyte * &H100
                     Testbyte = CByte(ReadFileStream.ReadByte)
-                    TagFrameSize24bit = TagFrameSize24bit + CInt(Testbyte)
+                    SizeOfFrame = SizeOfFrame + Testbyte
 
                     Testbyte = CByte(ReadFileStream.ReadByte)
-                    Dim TagSize16bit As Short = CShort(Testbyte) * &H100
+                    Dim FrameFlags As Short = Testbyte * &H100
                     Testbyte = CByte(ReadFileStream.ReadByte)
-                    TagSize16bit = TagSize16bit + CShort(Testbyte)
+                    FrameFlags = FrameFlags + Testbyte
 
-                    EndPosFrame = CInt(ReadFileStream.Position) + TagFrameSize24bit
+                    EndPosFrame = CInt(ReadFileStream.Position) + SizeOfFrame
 
-                    If InStr(TagListToBeRemoved, ListSeperator + Tag3Found + ListSeperator) = 0 Then
-                        Dim RemainingLen As Integer = (TagSize24bit + 10 - EndPosFrame)
+                    If InStr(TagListToBeRemoved, ListSeperator + FrameId + ListSeperator) = 0 Then
+                        Dim RemainingLen As Integer = (TagLength + 10 - EndPosFrame)
                         Dim RemainingBytes = New Byte(RemainingLen) {}
                         ReadFileStream.Position = EndPosFrame
                         ReadFileStream.Read(RemainingBytes, 0, RemainingLen)
@@ -887,7 +887,7 @@ Public Class SinglesChecks
                         Else
                             ReadFileStream.Position -= 1
                         End If
-                        LastFileName = LastFileName + "; Removed:" + Tag3Found
+                        LastFileName = LastFileName + "; Removed:" + FrameId
                     Else
                         ReadFileStream.Position = EndPosFrame
                         Testbyte = CByte(ReadFileStream.ReadByte)
@@ -899,7 +899,7 @@ Public Class SinglesChecks
                     End If
                 Loop Until BreakFromFor4
 
-                For i As Long = ReadFileStream.Position To TagSize24bit + 10 - 1
+                For i As Long = ReadFileStream.Position To TagLength + 10 - 1
                     ReadFileStream.WriteByte(0)
                 Next i
 
@@ -927,15 +927,15 @@ Public Class SinglesChecks
         Dim RelPathName As String
         Dim ReadFileStream As FileStream
         Dim Testbyte As Byte
-        Dim EndOfPreviousTag As Integer
+        Dim TagLength As Integer
 
         Dim IsID3V2 As Boolean
         Dim BreakFromFor4 As Boolean
         Dim BreakFromWhile4 As Boolean
 
-        Dim Tag As String
+        Dim FrameId As String
         Dim TagValue As String
-        Dim EndOfCurrentFrame As Integer
+        Dim StartPosFrameData As Integer
         Dim SizeOfFrame As Integer
         Dim TestInteger As Integer
         Dim FileNameOutput(1, 1) As String
@@ -994,45 +994,45 @@ Public Class SinglesChecks
             If Testbyte > &H7FS Then
                 IsID3V2 = False
             End If
-            EndOfPreviousTag = Testbyte * 128 * 128 * 128
+            TagLength = Testbyte * 128 * 128 * 128
             Testbyte = CByte(ReadFileStream.ReadByte)
             If Testbyte > &H7FS Then
                 IsID3V2 = False
             End If
-            EndOfPreviousTag += (Testbyte * 128 * 128)
+            TagLength += (Testbyte * 128 * 128)
             Testbyte = CByte(ReadFileStream.ReadByte)
             If Testbyte > &H7FS Then
                 IsID3V2 = False
             End If
-            EndOfPreviousTag += (Testbyte * 128)
+            TagLength += (Testbyte * 128)
             Testbyte = CByte(ReadFileStream.ReadByte)
             If Testbyte > &H7FS Then
                 IsID3V2 = False
             End If
-            EndOfPreviousTag += Testbyte
+            TagLength += Testbyte
 
             If IsID3V2 Then
                 BreakFromFor4 = False
                 Do
-                    Tag = CStr(Chr(ReadFileStream.ReadByte) + Chr(ReadFileStream.ReadByte) + Chr(ReadFileStream.ReadByte) + _
-                    Chr(ReadFileStream.ReadByte))
+                    FrameId = Chr(ReadFileStream.ReadByte) + Chr(ReadFileStream.ReadByte) + Chr(ReadFileStream.ReadByte) + _
+                    Chr(ReadFileStream.ReadByte)
                     Testbyte = CByte(ReadFileStream.ReadByte)
-                    SizeOfFrame = CInt(Testbyte) * &H100 * &H100 * &H100
+                    SizeOfFrame = Testbyte * &H100 * &H100 * &H100
                     Testbyte = CByte(ReadFileStream.ReadByte)
-                    SizeOfFrame += (CInt(Testbyte) * &H100 * &H100)
+                    SizeOfFrame += (Testbyte * &H100 * &H100)
                     Testbyte = CByte(ReadFileStream.ReadByte)
-                    SizeOfFrame += (CInt(Testbyte) * &H100)
+                    SizeOfFrame += (Testbyte * &H100)
                     Testbyte = CByte(ReadFileStream.ReadByte)
-                    SizeOfFrame += CInt(Testbyte)
+                    SizeOfFrame += Testbyte
                     Testbyte = CByte(ReadFileStream.ReadByte)
-                    Dim TagSize16bit As Integer = CInt(Testbyte) * &H100
+                    Dim FrameFlags As Integer = Testbyte * &H100
                     Testbyte = CByte(ReadFileStream.ReadByte)
-                    TagSize16bit += CInt(Testbyte)
+                    FrameFlags += Testbyte
 
-                    EndOfCurrentFrame = ReadFileStream.Position
+                    StartPosFrameData = ReadFileStream.Position
 
                     TagValue = ""
-                    If Tag = "TYER" OrElse Tag = "TCON" OrElse Tag = "TLAN" Then
+                    If FrameId = "TYER" OrElse FrameId = "TCON" OrElse FrameId = "TLAN" Then
                         Testbyte = CByte(ReadFileStream.ReadByte)
                         Select Case Testbyte
                             Case &H0 'ASCII
@@ -1057,10 +1057,10 @@ Public Class SinglesChecks
 
 
                             Case Else
-                                ListBoxPlaylist.Items.Add(FileName + " : Skipped unsupported encoding in frame : " + Tag)
+                                ListBoxPlaylist.Items.Add(FileName + " : Skipped unsupported encoding in frame : " + FrameId)
                                 ListBoxPlaylist.Refresh()
                         End Select
-                    ElseIf Tag = "POPM" Then
+                    ElseIf FrameId = "POPM" Then
                         Do
                             Testbyte = CByte(ReadFileStream.ReadByte)
                         Loop Until Testbyte = &H0
@@ -1086,7 +1086,7 @@ Public Class SinglesChecks
                         ReDim Preserve DirNameOutput(TestInteger + Totalmp3Files)
                     End If
 
-                    Select Case Tag
+                    Select Case FrameId
                         Case "TYER"
                             If CheckBoxPlaylistYear.CheckState <> CheckState.Unchecked _
                                 Or CheckBoxPlaylistDecade.CheckState <> CheckState.Unchecked Then
@@ -1148,7 +1148,7 @@ Public Class SinglesChecks
                             End If
                     End Select
 
-                    ReadFileStream.Position = EndOfCurrentFrame + SizeOfFrame
+                    ReadFileStream.Position = StartPosFrameData + SizeOfFrame
                     Testbyte = CByte(ReadFileStream.ReadByte)
                     If Testbyte = &H0 Or Testbyte = &HFFS Then
                         BreakFromFor4 = True
