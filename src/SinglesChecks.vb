@@ -129,8 +129,8 @@ Public Class SinglesChecks
         Dim RowCounter As Integer
         Dim TempChar As Char
         Dim ElementCounter As Integer
-        Dim BreakFromFor1 As Boolean
-        Dim BreakFromWhile1 As Boolean
+        Dim IgnoreElement As Boolean
+        Dim EndOfElements As Boolean
 
         Dim TestSplit As Char() = " "
 
@@ -147,8 +147,8 @@ Public Class SinglesChecks
             TestDirectoryName = SinglesDirGrid.Rows(RowCounter).Cells(1).Value
             ElementCounter = 0
             Do
-                BreakFromFor1 = False
-                BreakFromWhile1 = False
+                IgnoreElement = False
+                EndOfElements = False
                 Try
                     TestElementName = TestTrackName.Split(TestSplit)(ElementCounter)
 
@@ -157,7 +157,7 @@ Public Class SinglesChecks
                             SinglesCheck1ListBox.Items.Add("Ignoring 'ft' and/or 'vs': " & TestTrackName)
                             SinglesCheck1ListBox.Refresh()
                         End If
-                        BreakFromFor1 = True
+                        IgnoreElement = True
                     End If
 
                     TestElementDiminutive = TestElementName
@@ -170,10 +170,10 @@ Public Class SinglesChecks
                             SinglesCheck1ListBox.Items.Add("Ignoring : " + TestElementDiminutive + " in : " + TestTrackName)
                             SinglesCheck1ListBox.Refresh()
                         End If
-                        BreakFromFor1 = True
+                        IgnoreElement = True
                     End If
 
-                    If Not BreakFromFor1 And TestElementName <> "" Then
+                    If Not IgnoreElement And TestElementName <> "" Then
                         TempChar = TestElementName(0)
                         If Char.IsLetter(TempChar) And Char.IsLower(TempChar) Then
                             SinglesCheck1ListBox.Items.Add("Found : " + "'" + TestElementName + "' in : " + TestTrackName + " folder : " + TestDirectoryName)
@@ -181,10 +181,10 @@ Public Class SinglesChecks
                         End If
                     End If
                 Catch ex As Exception
-                    BreakFromWhile1 = True
+                    EndOfElements = True
                 End Try
                 ElementCounter += 1
-            Loop Until BreakFromWhile1
+            Loop Until EndOfElements
 
         Next
 
@@ -193,15 +193,15 @@ Public Class SinglesChecks
     Private Sub Check2Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Check2Button.Click
         Dim Counter_i As Integer
         Dim Counter_j As Integer
-        Dim j_End_Of_List As Integer
+        Dim ArtistEnd As Integer
 
         Dim TestTrackName As String
         Dim CompareTrackName As String
         Dim CompareTrackNameShort As String
 
-        Dim StartsWithTe As Boolean
-        Dim j_End_Of_List2 As Boolean
-        Dim Break2 As Boolean
+        Dim StartsWithThe As Boolean
+        Dim EndOfList As Boolean
+        Dim EndOfSearch As Boolean
 
         Dim TestSplit As String = " - "
 
@@ -216,16 +216,16 @@ Public Class SinglesChecks
         Counter_j = 0
         Do
             CompareTrackName = SinglesDirGrid.Rows(Counter_j).Cells(0).Value
-            j_End_Of_List = CompareTrackName.IndexOf(TestSplit)
-            CompareTrackNameShort = CompareTrackName.Substring(0, Math.Max(0, j_End_Of_List))
-            StartsWithTe = CompareTrackNameShort.StartsWith("The ")
+            ArtistEnd = CompareTrackName.IndexOf(TestSplit)
+            CompareTrackNameShort = CompareTrackName.Substring(0, Math.Max(0, ArtistEnd))
+            StartsWithThe = CompareTrackNameShort.StartsWith("The ")
 
             Check2ProgressBar.Value = Counter_j
             Counter_j += 1
-            j_End_Of_List2 = Counter_j > Totalmp3Files - 1
+            EndOfList = Counter_j > Totalmp3Files - 1
 
-            If StartsWithTe Or j_End_Of_List2 Then
-                Break2 = False
+            If StartsWithThe Or EndOfList Then
+                EndOfSearch = False
                 Counter_i = 0
                 Do
                     TestTrackName = SinglesDirGrid.Rows(Counter_i).Cells(0).Value
@@ -235,16 +235,16 @@ Public Class SinglesChecks
                         Case Is = CompareTrackNameShort
                             SinglesCheck2ListBox.Items.Add(TestTrackName + " <-> " + CompareTrackName)
                             SinglesCheck2ListBox.Refresh()
-                            Break2 = True
+                            EndOfSearch = True
                             Counter_i += 1
                         Case Is > CompareTrackNameShort
-                            Break2 = True
+                            EndOfSearch = True
                     End Select
                     If Counter_i > Totalmp3Files - 1 Then
-                        Break2 = True
+                        EndOfSearch = True
                     End If
-                Loop Until Break2
-                If j_End_Of_List2 Then
+                Loop Until EndOfSearch
+                If EndOfList Then
                     Exit Do
                 End If
             End If
@@ -254,7 +254,7 @@ Public Class SinglesChecks
     Private Sub Check3Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Check3Button.Click
         Dim Counter_i As Integer
         Dim Counter_j As Integer
-        Dim Counter_k As Integer
+        Dim ArtistEnd As Integer
         Dim Counter_l As Integer
         Dim Counter_m As Integer
 
@@ -264,10 +264,10 @@ Public Class SinglesChecks
         Dim CompareArtistName As String
         Dim LongArtistName As String
         Dim ShortArtistName As String
-        Dim FirstDiffCharIndexlong As Integer
+        Dim LengthDifference As Integer
 
-        Dim BreakFromFor3 As Boolean
-        Dim BreakFromWhile3 As Boolean
+        Dim SkipCompare As Boolean
+        Dim EndOfScan As Boolean
         Dim Last_CompareArtistName As String
 
         Dim TestSplit As String = " - "
@@ -283,8 +283,8 @@ Public Class SinglesChecks
         Last_CompareArtistName = ""
         Do
             TestTrackName = SinglesDirGrid.Rows(Counter_j).Cells(0).Value
-            Counter_k = TestTrackName.IndexOf(TestSplit)
-            TestArtistName = TestTrackName.Substring(0, Math.Max(0, Counter_k))
+            ArtistEnd = TestTrackName.IndexOf(TestSplit)
+            TestArtistName = TestTrackName.Substring(0, Math.Max(0, ArtistEnd))
 
             If TestArtistName.StartsWith("The ") Then
                 TestArtistName = TestArtistName.Remove(0, 4)
@@ -295,62 +295,62 @@ Public Class SinglesChecks
                 Last_CompareArtistName = TestArtistName
                 Counter_i = Counter_j + 1
                 Do
-                    BreakFromFor3 = False
+                    SkipCompare = False
                     CompareTrackName = SinglesDirGrid.Rows(Counter_i).Cells(0).Value
-                    Counter_k = CompareTrackName.IndexOf(TestSplit)
-                    CompareArtistName = CompareTrackName.Substring(0, Math.Max(0, Counter_k))
+                    ArtistEnd = CompareTrackName.IndexOf(TestSplit)
+                    CompareArtistName = CompareTrackName.Substring(0, Math.Max(0, ArtistEnd))
                     If CompareArtistName.StartsWith("The ") Then
                         CompareArtistName = CompareArtistName.Remove(0, 4)
                     End If
                     If CompareArtistName.Length < 4 Then
-                        BreakFromFor3 = True
+                        SkipCompare = True
                     End If
                     If TestArtistName.Length - CompareArtistName.Length > 2 Then
-                        BreakFromFor3 = True
+                        SkipCompare = True
                     End If
                     If CompareArtistName.Length - TestArtistName.Length > 2 Then
-                        BreakFromFor3 = True
+                        SkipCompare = True
                     End If
                     If TestArtistName = CompareArtistName Then
-                        BreakFromFor3 = True
+                        SkipCompare = True
                     End If
-                    If Not BreakFromFor3 Then
+                    If Not SkipCompare Then
                         LongArtistName = TestArtistName
                         ShortArtistName = CompareArtistName
                         If CompareArtistName.Length > TestArtistName.Length Then
                             ShortArtistName = TestArtistName
                             LongArtistName = CompareArtistName
                         End If
-                        FirstDiffCharIndexlong = LongArtistName.Length - ShortArtistName.Length
+                        LengthDifference = LongArtistName.Length - ShortArtistName.Length
                         Counter_l = 0
-                        BreakFromWhile3 = False
+                        EndOfScan = False
                         Do
                             If LongArtistName(Counter_l) <> ShortArtistName(Counter_l) Then
-                                BreakFromWhile3 = True
+                                EndOfScan = True
                             End If
-                            If Not BreakFromWhile3 Then
+                            If Not EndOfScan Then
                                 Counter_l += 1
                             End If
                             If Counter_l >= ShortArtistName.Length - 1 Then
-                                BreakFromWhile3 = True
+                                EndOfScan = True
                             End If
-                        Loop Until BreakFromWhile3
+                        Loop Until EndOfScan
 
                         'check last characters
                         Counter_m = LongArtistName.Length - 1
 
-                        BreakFromWhile3 = False
+                        EndOfScan = False
                         Do
-                            If LongArtistName(Counter_m) <> ShortArtistName(Counter_m - FirstDiffCharIndexlong) Then
-                                BreakFromWhile3 = True
+                            If LongArtistName(Counter_m) <> ShortArtistName(Counter_m - LengthDifference) Then
+                                EndOfScan = True
                             End If
-                            If Not BreakFromWhile3 Then
+                            If Not EndOfScan Then
                                 Counter_m -= 1
                             End If
-                            If Counter_m <= FirstDiffCharIndexlong Then
-                                BreakFromWhile3 = True
+                            If Counter_m <= LengthDifference Then
+                                EndOfScan = True
                             End If
-                        Loop Until BreakFromWhile3
+                        Loop Until EndOfScan
 
                         If Counter_m - Counter_l < 2 Then
                             SinglesCheck3ListBox.Items.Add(TestArtistName + " ? " + CompareArtistName + " (" + TestTrackName + " ; " + CompareTrackName)
@@ -383,8 +383,8 @@ Public Class SinglesChecks
 
         Dim StartPosFrameSize As Integer
 
-        Dim BreakFromFor4 As Boolean
-        Dim BreakFromWhile4 As Boolean
+        Dim EndOfFrames As Boolean
+        Dim EndOfFileList As Boolean
         Dim ListOutput As String
 
         Dim NbrOfNulTerminatedStr As Integer = 0
@@ -463,7 +463,7 @@ Public Class SinglesChecks
             If HasID3v2 Then
                 ListOutput = "Info:ID3v2.3 length (bytes)=" + Convert.ToString(TagLength)
 
-                BreakFromFor4 = False
+                EndOfFrames = False
                 Do
                     FrameId = Chr(ReadFileStream.ReadByte) + Chr(ReadFileStream.ReadByte) + Chr(ReadFileStream.ReadByte) + _
                     Chr(ReadFileStream.ReadByte)
@@ -520,11 +520,11 @@ Public Class SinglesChecks
                                 ListOutput = ListOutput + ", Error: Start mp3 not at TagLen+10!"
                             End If
                         End If
-                        BreakFromFor4 = True
+                        EndOfFrames = True
                     Else
                         ReadFileStream.Position -= 1
                     End If
-                Loop Until BreakFromFor4
+                Loop Until EndOfFrames
             Else
                 ListOutput = ListOutput + ", Info: file has no IDV2.3 header"
             End If
@@ -538,9 +538,9 @@ Public Class SinglesChecks
             ReadFileStream.Close()
             Counter_i += 1
             If Counter_i > Totalmp3Files - 1 Then
-                BreakFromWhile4 = True
+                EndOfFileList = True
             End If
-        Loop Until BreakFromWhile4
+        Loop Until EndOfFileList
 
         LogSw.WriteLine("Number of nul terminated strings in any frame = " + Convert.ToString(NbrOfNulTerminatedStr))
         LogSw.Close()
@@ -560,8 +560,8 @@ Public Class SinglesChecks
 
         Dim StartPosFrameSize As Integer
         Dim StartPosFrameData As Integer
-        Dim BreakFromFor4 As Boolean
-        Dim BreakFromWhile4 As Boolean
+        Dim EndOfFrames As Boolean
+        Dim EndOfFileList As Boolean
         Dim LanguageCode As String
         Dim InputLanguageStr As String
         Dim LanguageBytes As Byte()
@@ -629,7 +629,7 @@ Public Class SinglesChecks
             TagLength = TagLength + Testbyte
 
             If HasID3v2 Then
-                BreakFromFor4 = False
+                EndOfFrames = False
                 Do
                     FrameId = Chr(ReadFileStream.ReadByte) + Chr(ReadFileStream.ReadByte) + Chr(ReadFileStream.ReadByte) + _
                     Chr(ReadFileStream.ReadByte)
@@ -678,11 +678,11 @@ Public Class SinglesChecks
                     Testbyte = CByte(ReadFileStream.ReadByte)
                     If Testbyte = &H0 Or Testbyte = &HFFS Then
                         StartPosFrameSize = CInt(ReadFileStream.Position)
-                        BreakFromFor4 = True
+                        EndOfFrames = True
                     Else
                         ReadFileStream.Position -= 1
                     End If
-                Loop Until BreakFromFor4
+                Loop Until EndOfFrames
 
             Else
                 LastFileName = LastFileName + ListSeperator + "Info: file has no IDV2.3 header"
@@ -694,9 +694,9 @@ Public Class SinglesChecks
             ReadFileStream.Close()
             Counter_i += 1
             If Counter_i > Totalmp3Files - 1 Then
-                BreakFromWhile4 = True
+                EndOfFileList = True
             End If
-        Loop Until BreakFromWhile4
+        Loop Until EndOfFileList
     End Sub
 
     Private Sub ValidateLanguageInput()
@@ -736,8 +736,8 @@ Public Class SinglesChecks
         Dim TagLength As Integer
         Dim StartPosFrame As Integer
         Dim EndPosFrame As Integer
-        Dim BreakFromFor4 As Boolean
-        Dim BreakFromWhile4 As Boolean
+        Dim EndOfFrames As Boolean
+        Dim EndOfFileList As Boolean
         Dim TagListToBeRemoved As Object
 
 
@@ -847,7 +847,7 @@ Public Class SinglesChecks
             TagLength = TagLength + Testbyte
 
             If HasID3v2 Then
-                BreakFromFor4 = False
+                EndOfFrames = False
                 Do
                     StartPosFrame = CInt(ReadFileStream.Position)
 
@@ -883,7 +883,7 @@ Public Class SinglesChecks
 
                         Testbyte = CByte(ReadFileStream.ReadByte)
                         If Testbyte = &H0 Or Testbyte = &HFFS Then
-                            BreakFromFor4 = True
+                            EndOfFrames = True
                         Else
                             ReadFileStream.Position -= 1
                         End If
@@ -892,12 +892,12 @@ Public Class SinglesChecks
                         ReadFileStream.Position = EndPosFrame
                         Testbyte = CByte(ReadFileStream.ReadByte)
                         If Testbyte = &H0 Or Testbyte = &HFFS Then
-                            BreakFromFor4 = True
+                            EndOfFrames = True
                         Else
                             ReadFileStream.Position -= 1
                         End If
                     End If
-                Loop Until BreakFromFor4
+                Loop Until EndOfFrames
 
                 For i As Long = ReadFileStream.Position To TagLength + 10 - 1
                     ReadFileStream.WriteByte(0)
@@ -913,9 +913,9 @@ Public Class SinglesChecks
             ReadFileStream.Close()
             Counter_i += 1
             If Counter_i > Totalmp3Files - 1 Then
-                BreakFromWhile4 = True
+                EndOfFileList = True
             End If
-        Loop Until BreakFromWhile4
+        Loop Until EndOfFileList
     End Sub
 
     Private Sub ButtonGeneratePlaylists_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonGeneratePlaylists.Click
@@ -930,8 +930,8 @@ Public Class SinglesChecks
         Dim TagLength As Integer
 
         Dim IsID3V2 As Boolean
-        Dim BreakFromFor4 As Boolean
-        Dim BreakFromWhile4 As Boolean
+        Dim EndOfFrames As Boolean
+        Dim EndOfFileList As Boolean
 
         Dim FrameId As String
         Dim TagValue As String
@@ -1012,7 +1012,7 @@ Public Class SinglesChecks
             TagLength += Testbyte
 
             If IsID3V2 Then
-                BreakFromFor4 = False
+                EndOfFrames = False
                 Do
                     FrameId = Chr(ReadFileStream.ReadByte) + Chr(ReadFileStream.ReadByte) + Chr(ReadFileStream.ReadByte) + _
                     Chr(ReadFileStream.ReadByte)
@@ -1151,20 +1151,20 @@ Public Class SinglesChecks
                     ReadFileStream.Position = StartPosFrameData + SizeOfFrame
                     Testbyte = CByte(ReadFileStream.ReadByte)
                     If Testbyte = &H0 Or Testbyte = &HFFS Then
-                        BreakFromFor4 = True
+                        EndOfFrames = True
                     Else
                         ReadFileStream.Position -= 1
                     End If
-                Loop Until BreakFromFor4
+                Loop Until EndOfFrames
 
 
             End If
             ReadFileStream.Close()
             Counter_i += 1
             If Counter_i > Totalmp3Files - 1 Then
-                BreakFromWhile4 = True
+                EndOfFileList = True
             End If
-        Loop Until BreakFromWhile4
+        Loop Until EndOfFileList
         ReDim Preserve FileNameOutput(1, NbrOfEntries - 1)
         ReDim Preserve DirNameOutput(NbrOfEntries - 1)
 
