@@ -558,7 +558,6 @@ Public Class SinglesChecks
         Dim SizeOfFrame As Integer
         Dim FrameFlags As Integer
 
-        Dim StartPosFrameSize As Integer
         Dim StartPosFrameData As Integer
         Dim EndOfFrames As Boolean
         Dim EndOfFileList As Boolean
@@ -574,11 +573,11 @@ Public Class SinglesChecks
         CheckLyricsLanProgressBar.Maximum = Totalmp3Files - 1
 
         Counter_i = 0
-        Dim LastFileName = ""
+        Dim ListOutput = ""
         Do
             CheckLyricsLanProgressBar.Value = Counter_i
             TestFileName = SinglesDirGrid.Rows(Counter_i).Cells(0).Value
-            LastFileName = TestFileName
+            ListOutput = TestFileName
             ReadFileStream = File.Open(CStr(SinglesDirGrid.Rows(Counter_i).Cells(1).Value) + "\" + TestFileName, _
                                        FileMode.Open, FileAccess.ReadWrite)
 
@@ -652,10 +651,10 @@ Public Class SinglesChecks
 
                     If FrameId = "USLT" Or FrameId = "SYLT" Then
                         If FrameId = "USLT" Then
-                            LastFileName = LastFileName + ListSeperator + "USLT frame found at position " + _
+                            ListOutput = ListOutput + ListSeperator + "USLT frame found at position " + _
                                 Convert.ToString(ReadFileStream.Position)
                         ElseIf FrameId = "SYLT" Then
-                            LastFileName = LastFileName + ListSeperator + "SYLT frame found at position " + _
+                            ListOutput = ListOutput + ListSeperator + "SYLT frame found at position " + _
                                 Convert.ToString(ReadFileStream.Position)
                         End If
 
@@ -663,21 +662,20 @@ Public Class SinglesChecks
                         Select Case Testbyte
                             Case 0 To 1
                                 LanguageCode = Chr(ReadFileStream.ReadByte) + Chr(ReadFileStream.ReadByte) + Chr(ReadFileStream.ReadByte)
-                                LastFileName = LastFileName + ListSeperator + "language code:" + LanguageCode
+                                ListOutput = ListOutput + ListSeperator + "language code:" + LanguageCode
                                 InputLanguageStr = LanguageInput.Text
                                 LanguageBytes = System.Text.Encoding.ASCII.GetBytes(InputLanguageStr)
                                 ReadFileStream.Position -= 3
                                 ReadFileStream.Write(LanguageBytes, 0, 3)
-                                LastFileName = LastFileName + ListSeperator + "-> changed to " + InputLanguageStr
+                                ListOutput = ListOutput + ListSeperator + "-> changed to " + InputLanguageStr
                             Case Else
-                                LastFileName = LastFileName + ListSeperator + "Unsupported text coding:" + _
+                                ListOutput = ListOutput + ListSeperator + "Unsupported text coding:" + _
                                     Convert.ToString(Testbyte)
                         End Select
                     End If
                     ReadFileStream.Position = StartPosFrameData + SizeOfFrame
                     Testbyte = CByte(ReadFileStream.ReadByte)
                     If Testbyte = &H0 Or Testbyte = &HFFS Then
-                        StartPosFrameSize = CInt(ReadFileStream.Position)
                         EndOfFrames = True
                     Else
                         ReadFileStream.Position -= 1
@@ -685,10 +683,10 @@ Public Class SinglesChecks
                 Loop Until EndOfFrames
 
             Else
-                LastFileName = LastFileName + ListSeperator + "Info: file has no IDV2.3 header"
+                ListOutput = ListOutput + ListSeperator + "Info: file has no IDV2.3 header"
             End If
 
-            SinglesCheckLyricsLanListBox.Items.Add(LastFileName)
+            SinglesCheckLyricsLanListBox.Items.Add(ListOutput)
             SinglesCheckLyricsLanListBox.SelectedIndex = Counter_i
             SinglesCheckLyricsLanListBox.Refresh()
             ReadFileStream.Close()
@@ -749,7 +747,7 @@ Public Class SinglesChecks
         RemoveTagsProgressBar.Maximum = Totalmp3Files - 1
 
         Counter_i = 0
-        Dim LastFileName As String = ""
+        Dim ListOutput As String = ""
         TagListToBeRemoved = ListSeperator
         If CheckBoxDeleteFrameContentGroup.CheckState <> CheckState.Unchecked Then
             TagListToBeRemoved = TagListToBeRemoved + Microsoft.VisualBasic.Left(CheckBoxDeleteFrameContentGroup.Text, 4) + ListSeperator
@@ -796,7 +794,7 @@ Public Class SinglesChecks
         Do
             RemoveTagsProgressBar.Value = Counter_i
             TestFileName = SinglesDirGrid.Rows(Counter_i).Cells(0).Value
-            LastFileName = TestFileName
+            ListOutput = TestFileName
             ReadFileStream = File.Open(CStr(SinglesDirGrid.Rows(Counter_i).Cells(1).Value) + "\" + TestFileName, _
                 FileMode.Open, FileAccess.ReadWrite)
 
@@ -887,7 +885,7 @@ Public Class SinglesChecks
                         Else
                             ReadFileStream.Position -= 1
                         End If
-                        LastFileName = LastFileName + "; Removed:" + FrameId
+                        ListOutput = ListOutput + "; Removed:" + FrameId
                     Else
                         ReadFileStream.Position = EndPosFrame
                         Testbyte = CByte(ReadFileStream.ReadByte)
@@ -904,10 +902,10 @@ Public Class SinglesChecks
                 Next i
 
             Else
-                LastFileName = LastFileName + ListSeperator + "Info: file has no IDV2.3 header"
+                ListOutput = ListOutput + ListSeperator + "Info: file has no IDV2.3 header"
             End If
 
-            SinglesCheckRemoveTagsListBox.Items.Add(LastFileName)
+            SinglesCheckRemoveTagsListBox.Items.Add(ListOutput)
             SinglesCheckRemoveTagsListBox.SelectedIndex = Counter_i
             SinglesCheckRemoveTagsListBox.Refresh()
             ReadFileStream.Close()
