@@ -736,7 +736,7 @@ Public Class SinglesChecks
         Dim EndPosFrame As Integer
         Dim EndOfFrames As Boolean
         Dim EndOfFileList As Boolean
-        Dim TagListToBeRemoved As Object
+        Dim TagListToBeRemoved As String
 
 
         SinglesCheckRemoveTagsListBox.Items.Clear()
@@ -1278,6 +1278,6 @@ Public Class SinglesChecks
         CheckBoxPlayListHigherRating.Enabled = CheckBoxPlaylistRating.Checked
     End Sub
 
-    Private Sub TabControl1_TabIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabControl1.Selected
+    Private Sub TabControl1_Selected(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabControl1.Selected
     End Sub
 End Class
