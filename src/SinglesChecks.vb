@@ -1037,19 +1037,19 @@ Public Class SinglesChecks
                                 For TestInteger = 1 To SizeOfFrame - 1
                                     Testbyte = CByte(ReadFileStream.ReadByte)
                                     If Testbyte > 0 Then
-                                        TagValue = CStr(TagValue + Chr(Testbyte))
+                                        TagValue = TagValue + Chr(Testbyte)
                                     End If
                                 Next
                             Case &H1 'Unicode
                                 Testbyte = CByte(ReadFileStream.ReadByte)
                                 Testbyte = CByte(ReadFileStream.ReadByte)
-                                For TestInteger = 1 To CInt(SizeOfFrame - 3) Step 2
+                                For TestInteger = 1 To SizeOfFrame - 3 Step 2
                                     Dim CharCode As Integer = ReadFileStream.ReadByte + ReadFileStream.ReadByte * &H100
                                     If Testbyte = &HFFS Then 'byte order mark FE FF: big-endian
                                         CharCode = (CharCode And &HFF) * &H100 + (CharCode >> 8)
                                     End If
                                     If CharCode > 0 Then
-                                        TagValue = CStr(TagValue + ChrW(CharCode))
+                                        TagValue = TagValue + ChrW(CharCode)
                                     End If
                                 Next
 
@@ -1198,7 +1198,7 @@ Public Class SinglesChecks
         TextBoxAction.Refresh()
         For NbrOfEntries = 0 To TestInteger
             ProgressBarPlaylists.Value = NbrOfEntries
-            PlaylistEntry = CStr(FileNameOutput(0, NbrOfEntries))
+            PlaylistEntry = FileNameOutput(0, NbrOfEntries)
             FileName = FileNameOutput(1, NbrOfEntries)
             If PlayListFolderStr = "" Then
                 PlayListFolderStr = InvoerFolderStr
